@@ -1,0 +1,3 @@
+Public Class Formindicadoresvb
+
+End Class

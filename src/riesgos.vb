@@ -1,0 +1,3 @@
+Public Class riesgos
+
+End Class
