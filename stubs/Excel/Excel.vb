@@ -56,7 +56,7 @@ Namespace Microsoft.Office.Interop.Excel
         ''' <summary>Writes a one-page PDF that lists the workbook, its written cells and its pictures.</summary>
         Public Sub ExportAsFixedFormat(Type As XlFixedFormatType, Filename As String, Optional Quality As XlFixedFormatQuality = XlFixedFormatQuality.xlQualityStandard,
                                        Optional IncludeDocProperties As Boolean = False, Optional IgnorePrintAreas As Boolean = False)
-            Dim lines As New List(Of String) From {"Libro: " & fileName}
+            Dim lines As New List(Of String) From {"Libro: " & Me.fileName}
             For s = 1 To sheetList.Count
                 For Each cell In sheetList(s - 1).Written
                     lines.Add(String.Format("Hoja {0}, fila {1}, columna {2}: {3}", s, cell.Key.Item1, cell.Key.Item2, cell.Value))

@@ -79,6 +79,7 @@ Public Class FichaTests
 
         Dim text = Save(ficha)
         Assert.StartsWith("%PDF-", text)
+        Assert.Contains("editable.xlsx", text)
         For Each cell In {"fila 6, columna 4: Jefe de obra", "fila 6, columna 16: 4", "fila 11, columna 14: Usar protección auditiva",
                           "fila 22, columna 8: Ninguna", "fila 2, columna 14: Fecha de vigencia: 01/01/2027",
                           "fila 3, columna 14: Fecha de ultima revisión: 15/12/2026"}
