@@ -10,7 +10,7 @@ Public Class MenuTests
         Assert.InRange(Settings.Caducidad, before.AddDays(30), DateTime.Now.AddDays(30))
         Assert.Equal(CStr(Settings.Caducidad), menu.Label2.Text)
         Pump(Function() menu.Label3.Text <> "")
-        Assert.Equal(CStr(DateTime.Now), menu.Label3.Text)
+        Assert.InRange(CDate(menu.Label3.Text), before.AddSeconds(-1), DateTime.Now)
     End Sub
 
     <Fact>
