@@ -99,7 +99,7 @@ Public Class FichaTests
     End Sub
 
     <Fact>
-    Sub RegresarQuitsExcelAndAsksNoForANewFichaSiForTheMenu()
+    Sub RegresarQuitsExcelAndAsksNoForANewFichaSiForTheMenuOrClose()
         Dim ficha = OpenFicha()
         ficha.Generar.PerformClick()
         Assert.True(ficha.IsDisposed)
@@ -117,6 +117,11 @@ Public Class FichaTests
         ask.Button88.PerformClick()
         Assert.True(ask.IsDisposed)
         Assert.True(Open(Of FormMenu).Visible)
+
+        ask = New Form3
+        ask.Show()
+        Raise(ask.Btnpp, "OnClick", EventArgs.Empty)
+        Assert.True(ask.IsDisposed)
     End Sub
 
     <Fact>
