@@ -26,10 +26,14 @@ Public Class Form2
     End Sub
     Dim fila As Integer = 10
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        ' Quit before the references are dropped, or the Excel instance keeps running.
+        ' Close the changed workbook without saving, or Quit meets a hidden save prompt, and collect
+        ' the dropped references, or the Excel instance keeps running.
+        Libro.Close(False)
         ExcelApp.Quit()
         Libro = Nothing
         ExcelApp = Nothing
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Me.Close()
     End Sub
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
@@ -93,9 +97,12 @@ Public Class Form2
         ComboBox3.Text = String.Empty
     End Sub
     Private Sub Generar_Click(sender As Object, e As EventArgs) Handles Generar.Click
+        Libro.Close(False)
         ExcelApp.Quit()
         Libro = Nothing
         ExcelApp = Nothing
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Form3.Show()
         Me.Close()
     End Sub

@@ -24,27 +24,49 @@ Namespace Microsoft.Office.Interop.Excel
     Public Class Application
         Public ReadOnly Property Workbooks As New Workbooks
 
-        ' Nothing runs outside this process, so there is nothing left to end.
+        ' Nothing runs outside this process. As in Excel, a workbook with unsaved changes stays open
+        ' (Excel would wait, hidden, for the answer to its save prompt) and keeps the instance alive.
         Public Sub Quit()
+            Workbooks.Opened.RemoveAll(Function(book) Not book.Changed)
         End Sub
     End Class
 
     Public Class Workbooks
+        Friend ReadOnly Opened As New List(Of Workbook)
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return Opened.Count
+            End Get
+        End Property
+
         Public Function Open(Filename As String) As Workbook
             If Not File.Exists(Filename) Then
                 Throw New COMException("'" & Filename & "' could not be found.", &H800A03EC)
             End If
-            Return New Workbook(Filename)
+            Opened.Add(New Workbook(Me, Filename))
+            Return Opened.Last()
         End Function
     End Class
 
     Public Class Workbook
+        Private ReadOnly books As Workbooks
         Private ReadOnly fileName As String
         ' The template holds one sheet.
         Private ReadOnly sheetList As New List(Of Worksheet) From {New Worksheet}
 
-        Friend Sub New(fileName As String)
+        Friend Sub New(books As Workbooks, fileName As String)
+            Me.books = books
             Me.fileName = fileName
+        End Sub
+
+        Friend Function Changed() As Boolean
+            Return sheetList.Any(Function(sheet) sheet.Written.Count > 0 OrElse sheet.Shapes.Pictures.Count > 0)
+        End Function
+
+        ''' <summary>Closes the workbook. Only SaveChanges False is called, so the changes are dropped.</summary>
+        Public Sub Close(Optional SaveChanges As Object = Nothing)
+            books.Opened.Remove(Me)
         End Sub
 
         Public ReadOnly Property Sheets(index As Integer) As Worksheet

@@ -58,6 +58,7 @@ Public Class FichaTests
             Next
             Assert.Equal({"Numero Maximo de actividades ingresadas"}, answers.Seen)
             Assert.Equal("10", ficha.Contador.Text)
+
         End Using
     End Sub
 
@@ -101,9 +102,13 @@ Public Class FichaTests
     <Fact>
     Sub RegresarQuitsExcelAndAsksNoForANewFichaSiForTheMenuOrClose()
         Dim ficha = OpenFicha()
+        Fill(ficha, "Soldar")
+        ficha.Agregar.PerformClick()
+        Dim excel = Field(ficha, "ExcelApp")
         ficha.Generar.PerformClick()
         Assert.True(ficha.IsDisposed)
         Assert.Null(Field(ficha, "ExcelApp"))
+        Assert.Equal(0, excel.Workbooks.Count)
         Dim ask = Open(Of Form3)()
         Assert.Equal("No", ask.Si.Text)
         ask.Si.PerformClick()
@@ -132,8 +137,12 @@ Public Class FichaTests
         Raise(ficha.Panel1, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 30, 25, 0))
         Assert.Equal(New Drawing.Point(start.X + 20, start.Y + 15), ficha.Location)
 
+        Fill(ficha, "Soldar")
+        ficha.Agregar.PerformClick()
+        Dim excel = Field(ficha, "ExcelApp")
         Raise(ficha.PictureBox1, "OnClick", EventArgs.Empty)
         Assert.True(ficha.IsDisposed)
         Assert.Null(Field(ficha, "ExcelApp"))
+        Assert.Equal(0, excel.Workbooks.Count)
     End Sub
 End Class
