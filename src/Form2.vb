@@ -71,9 +71,12 @@ Public Class Form2
         Dim Probabilidad As String
         Dim Severidad As String
         'AGREGAR PUESTO A UNA LISTA 
-        If fila <= 20 Then
+        If fila < 20 Then
             fila += 1
             Contador.Text = fila - 10 ' CONTADOR
+        Else
+            MsgBox("Numero Maximo de actividades ingresadas")
+            Exit Sub
         End If
         If Contador.Text = 11 Then
             Contador.Text -= 1

@@ -59,6 +59,12 @@ Public Class FichaTests
             Assert.Equal({"Numero Maximo de actividades ingresadas"}, answers.Seen)
             Assert.Equal("10", ficha.Contador.Text)
 
+            Fill(ficha, "Tarea 11")
+            ficha.Agregar.PerformClick()
+            Assert.Equal(2, answers.Seen.Count)
+            Dim sheet = Field(ficha, "Libro").Sheets(1)
+            Assert.Equal("Tarea 10", sheet.Cells(20, 3))
+            Assert.Null(sheet.Cells(21, 3))
         End Using
     End Sub
 
