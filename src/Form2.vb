@@ -55,7 +55,7 @@ Public Class Form2
         Libro.Sheets(1).Cells(3, 14) = Actualizacion ' imprime la fecha futura
         'Guardar el archivo excel como un pdf
         SaveFileDialog1.DefaultExt = "*.pdf"
-        SaveFileDialog1.FileName = "Nombre"
+        SaveFileDialog1.FileName = Nombre
         SaveFileDialog1.Filter = "PDF(*.pdf)|*.pdf"
         If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then
             Exit Sub
