@@ -24,10 +24,10 @@ Partial Class Form3
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form3))
         Me.Label1 = New System.Windows.Forms.Label()
+        Me.No = New System.Windows.Forms.Button()
         Me.Si = New System.Windows.Forms.Button()
-        Me.Button88 = New System.Windows.Forms.Button()
-        Me.Btnpp = New System.Windows.Forms.PictureBox()
-        CType(Me.Btnpp, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Cerrar = New System.Windows.Forms.PictureBox()
+        CType(Me.Cerrar, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Label1
@@ -41,6 +41,20 @@ Partial Class Form3
         Me.Label1.TabIndex = 0
         Me.Label1.Text = " Desea salir ?"
         '
+        'No
+        '
+        Me.No.BackColor = System.Drawing.Color.FromArgb(CType(CType(7, Byte), Integer), CType(CType(121, Byte), Integer), CType(CType(228, Byte), Integer))
+        Me.No.FlatAppearance.BorderSize = 0
+        Me.No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.No.Font = New System.Drawing.Font("Century Gothic", 10.0!)
+        Me.No.ForeColor = System.Drawing.Color.White
+        Me.No.Location = New System.Drawing.Point(59, 96)
+        Me.No.Name = "No"
+        Me.No.Size = New System.Drawing.Size(120, 36)
+        Me.No.TabIndex = 20
+        Me.No.Text = "No"
+        Me.No.UseVisualStyleBackColor = False
+        '
         'Si
         '
         Me.Si.BackColor = System.Drawing.Color.FromArgb(CType(CType(7, Byte), Integer), CType(CType(121, Byte), Integer), CType(CType(228, Byte), Integer))
@@ -48,38 +62,24 @@ Partial Class Form3
         Me.Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Si.Font = New System.Drawing.Font("Century Gothic", 10.0!)
         Me.Si.ForeColor = System.Drawing.Color.White
-        Me.Si.Location = New System.Drawing.Point(59, 96)
+        Me.Si.Location = New System.Drawing.Point(223, 96)
         Me.Si.Name = "Si"
         Me.Si.Size = New System.Drawing.Size(120, 36)
-        Me.Si.TabIndex = 20
-        Me.Si.Text = "No"
+        Me.Si.TabIndex = 21
+        Me.Si.Text = "Si"
         Me.Si.UseVisualStyleBackColor = False
         '
-        'Button88
+        'Cerrar
         '
-        Me.Button88.BackColor = System.Drawing.Color.FromArgb(CType(CType(7, Byte), Integer), CType(CType(121, Byte), Integer), CType(CType(228, Byte), Integer))
-        Me.Button88.FlatAppearance.BorderSize = 0
-        Me.Button88.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button88.Font = New System.Drawing.Font("Century Gothic", 10.0!)
-        Me.Button88.ForeColor = System.Drawing.Color.White
-        Me.Button88.Location = New System.Drawing.Point(223, 96)
-        Me.Button88.Name = "Button88"
-        Me.Button88.Size = New System.Drawing.Size(120, 36)
-        Me.Button88.TabIndex = 21
-        Me.Button88.Text = "Si"
-        Me.Button88.UseVisualStyleBackColor = False
-        '
-        'Btnpp
-        '
-        Me.Btnpp.BackColor = System.Drawing.Color.FromArgb(CType(CType(32, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(81, Byte), Integer))
-        Me.Btnpp.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Btnpp.Image = CType(resources.GetObject("Btnpp.Image"), System.Drawing.Image)
-        Me.Btnpp.Location = New System.Drawing.Point(371, 12)
-        Me.Btnpp.Name = "Btnpp"
-        Me.Btnpp.Size = New System.Drawing.Size(16, 16)
-        Me.Btnpp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.Btnpp.TabIndex = 23
-        Me.Btnpp.TabStop = False
+        Me.Cerrar.BackColor = System.Drawing.Color.FromArgb(CType(CType(32, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(81, Byte), Integer))
+        Me.Cerrar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Cerrar.Image = CType(resources.GetObject("Cerrar.Image"), System.Drawing.Image)
+        Me.Cerrar.Location = New System.Drawing.Point(371, 12)
+        Me.Cerrar.Name = "Cerrar"
+        Me.Cerrar.Size = New System.Drawing.Size(16, 16)
+        Me.Cerrar.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.Cerrar.TabIndex = 23
+        Me.Cerrar.TabStop = False
         '
         'Form3
         '
@@ -87,23 +87,23 @@ Partial Class Form3
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(32, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(81, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(399, 179)
-        Me.Controls.Add(Me.Btnpp)
-        Me.Controls.Add(Me.Button88)
+        Me.Controls.Add(Me.Cerrar)
         Me.Controls.Add(Me.Si)
+        Me.Controls.Add(Me.No)
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "Form3"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Form3"
-        CType(Me.Btnpp, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Cerrar, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
 
     Friend WithEvents Label1 As Label
+    Friend WithEvents No As Button
     Friend WithEvents Si As Button
-    Friend WithEvents Button88 As Button
-    Friend WithEvents Btnpp As PictureBox
+    Friend WithEvents Cerrar As PictureBox
 End Class

@@ -1,18 +1,15 @@
 Public Class Form3
 
-    Private Sub Btnpp_Click(sender As Object, e As EventArgs) Handles Btnpp.Click
+    Private Sub Cerrar_Click(sender As Object, e As EventArgs) Handles Cerrar.Click
         Me.Close()
     End Sub
 
-    Private Sub Button88_Click(sender As Object, e As EventArgs) Handles Button88.Click
+    Private Sub Si_Click(sender As Object, e As EventArgs) Handles Si.Click
         My.Forms.FormMenu.Show()
         Me.Close()
     End Sub
 
-    ''' <summary>
-    ''' This button is captioned No and opens Form2; the Si-captioned Button88 opens the menu.
-    ''' </summary>
-    Private Sub Si_Click(sender As Object, e As EventArgs) Handles Si.Click
+    Private Sub No_Click(sender As Object, e As EventArgs) Handles No.Click
         My.Forms.Form2.Show()
         Me.Close()
     End Sub

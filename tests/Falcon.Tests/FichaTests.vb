@@ -116,22 +116,22 @@ Public Class FichaTests
         Assert.Null(Field(ficha, "ExcelApp"))
         Assert.Equal(0, excel.Workbooks.Count)
         Dim ask = Open(Of Form3)()
-        Assert.Equal("No", ask.Si.Text)
-        ask.Si.PerformClick()
+        Assert.Equal("No", ask.No.Text)
+        ask.No.PerformClick()
         Assert.True(ask.IsDisposed)
         Dim again = Open(Of Form2)()
         Assert.NotSame(ficha, again)
 
         again.Generar.PerformClick()
         ask = Open(Of Form3)()
-        Assert.Equal("Si", ask.Button88.Text)
-        ask.Button88.PerformClick()
+        Assert.Equal("Si", ask.Si.Text)
+        ask.Si.PerformClick()
         Assert.True(ask.IsDisposed)
         Assert.True(Open(Of FormMenu).Visible)
 
         ask = New Form3
         ask.Show()
-        Raise(ask.Btnpp, "OnClick", EventArgs.Empty)
+        Raise(ask.Cerrar, "OnClick", EventArgs.Empty)
         Assert.True(ask.IsDisposed)
     End Sub
 
