@@ -25,7 +25,7 @@ Partial Class FormMenu
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormMenu))
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
-        Me.inidcadores = New System.Windows.Forms.Button()
+        Me.indicadores = New System.Windows.Forms.Button()
         Me.puestos = New System.Windows.Forms.Button()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
@@ -49,19 +49,19 @@ Partial Class FormMenu
         Me.PictureBox2.TabIndex = 3
         Me.PictureBox2.TabStop = False
         '
-        'inidcadores
+        'indicadores
         '
-        Me.inidcadores.BackColor = System.Drawing.Color.FromArgb(CType(CType(7, Byte), Integer), CType(CType(121, Byte), Integer), CType(CType(228, Byte), Integer))
-        Me.inidcadores.FlatAppearance.BorderSize = 0
-        Me.inidcadores.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.inidcadores.Font = New System.Drawing.Font("Century Gothic", 10.0!)
-        Me.inidcadores.ForeColor = System.Drawing.Color.White
-        Me.inidcadores.Location = New System.Drawing.Point(62, 225)
-        Me.inidcadores.Name = "inidcadores"
-        Me.inidcadores.Size = New System.Drawing.Size(224, 36)
-        Me.inidcadores.TabIndex = 16
-        Me.inidcadores.Text = "Matriz de indicadores"
-        Me.inidcadores.UseVisualStyleBackColor = False
+        Me.indicadores.BackColor = System.Drawing.Color.FromArgb(CType(CType(7, Byte), Integer), CType(CType(121, Byte), Integer), CType(CType(228, Byte), Integer))
+        Me.indicadores.FlatAppearance.BorderSize = 0
+        Me.indicadores.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.indicadores.Font = New System.Drawing.Font("Century Gothic", 10.0!)
+        Me.indicadores.ForeColor = System.Drawing.Color.White
+        Me.indicadores.Location = New System.Drawing.Point(62, 225)
+        Me.indicadores.Name = "indicadores"
+        Me.indicadores.Size = New System.Drawing.Size(224, 36)
+        Me.indicadores.TabIndex = 16
+        Me.indicadores.Text = "Matriz de indicadores"
+        Me.indicadores.UseVisualStyleBackColor = False
         '
         'puestos
         '
@@ -148,7 +148,7 @@ Partial Class FormMenu
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.puestos)
-        Me.Controls.Add(Me.inidcadores)
+        Me.Controls.Add(Me.indicadores)
         Me.Controls.Add(Me.PictureBox2)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -162,7 +162,7 @@ Partial Class FormMenu
 
     End Sub
     Friend WithEvents PictureBox2 As PictureBox
-    Friend WithEvents inidcadores As Button
+    Friend WithEvents indicadores As Button
     Friend WithEvents puestos As Button
     Friend WithEvents PictureBox1 As PictureBox
     Friend WithEvents Timer1 As Timer

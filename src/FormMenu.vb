@@ -1,5 +1,5 @@
 Public Class FormMenu
-    Private Sub inidcadores_Click(sender As Object, e As EventArgs) Handles inidcadores.Click
+    Private Sub indicadores_Click(sender As Object, e As EventArgs) Handles indicadores.Click
         Formindicadoresvb.Show()
         Me.Close()
     End Sub

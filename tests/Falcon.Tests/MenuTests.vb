@@ -51,7 +51,7 @@ Public Class MenuTests
     Sub MenuButtonsOpenTheirScreensAndClose()
         Dim menu As New FormMenu
         menu.Show()
-        menu.inidcadores.PerformClick()
+        menu.indicadores.PerformClick()
         Assert.True(menu.IsDisposed)
         Assert.Equal("Matriz de indicadores", Open(Of Formindicadoresvb).Text)
 
