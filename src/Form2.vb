@@ -61,9 +61,8 @@ Public Class Form2
             Exit Sub
         End If
         ' Guardar archivo
-        Dim ProgramPath As String = SaveFileDialog1.FileName
         ' Exports the whole workbook. The fourth argument, True, is IncludeDocProperties.
-        Libro.ExportAsFixedFormat(Microsoft.Office.Interop.Excel.XlFixedFormatType.xlTypePDF, ProgramPath, Microsoft.Office.Interop.Excel.XlFixedFormatQuality.xlQualityStandard, True, )
+        Libro.ExportAsFixedFormat(Microsoft.Office.Interop.Excel.XlFixedFormatType.xlTypePDF, SaveFileDialog1.FileName, Microsoft.Office.Interop.Excel.XlFixedFormatQuality.xlQualityStandard, True)
     End Sub
     Private Sub Agregar_Click(sender As Object, e As EventArgs) Handles Agregar.Click
         Dim Puesto As String
