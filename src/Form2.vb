@@ -65,11 +65,11 @@ Public Class Form2
         Libro.ExportAsFixedFormat(Microsoft.Office.Interop.Excel.XlFixedFormatType.xlTypePDF, SaveFileDialog1.FileName, Microsoft.Office.Interop.Excel.XlFixedFormatQuality.xlQualityStandard, True)
     End Sub
     Private Sub Agregar_Click(sender As Object, e As EventArgs) Handles Agregar.Click
-        Dim Puesto As String
+        Dim Actividad As String
         Dim Riesgo As String
         Dim Probabilidad As String
         Dim Severidad As String
-        'AGREGAR PUESTO A UNA LISTA 
+        'AGREGAR ACTIVIDAD A UNA LISTA 
         If fila < 20 Then
             fila += 1
             Contador.Text = fila - 10 ' CONTADOR
@@ -80,7 +80,7 @@ Public Class Form2
         If Contador.Text = 11 Then
             Contador.Text -= 1
         End If
-        Puesto = TextBox3.Text
+        Actividad = TextBox3.Text
         Riesgo = ComboBox1.Text
         Probabilidad = ComboBox2.Text
         Severidad = ComboBox3.Text
@@ -89,7 +89,7 @@ Public Class Form2
             MsgBox("Numero Maximo de actividades ingresadas")
         End If
         ' ---------------------------------------------------------------
-        Libro.Sheets(1).Cells(fila, 3) = Puesto
+        Libro.Sheets(1).Cells(fila, 3) = Actividad
         Libro.Sheets(1).Cells(fila, 4) = Riesgo
         Libro.Sheets(1).Cells(fila, 5) = Probabilidad
         Libro.Sheets(1).Cells(fila, 8) = Severidad
