@@ -39,7 +39,7 @@ Partial Class Form2
         Me.Label7 = New System.Windows.Forms.Label()
         Me.TextBox4 = New System.Windows.Forms.TextBox()
         Me.Guardar = New System.Windows.Forms.Button()
-        Me.Generar = New System.Windows.Forms.Button()
+        Me.Regresar = New System.Windows.Forms.Button()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.Label8 = New System.Windows.Forms.Label()
@@ -234,19 +234,19 @@ Partial Class Form2
         Me.Guardar.Text = "Guardar ficha"
         Me.Guardar.UseVisualStyleBackColor = False
         '
-        'Generar
+        'Regresar
         '
-        Me.Generar.BackColor = System.Drawing.Color.FromArgb(CType(CType(7, Byte), Integer), CType(CType(121, Byte), Integer), CType(CType(228, Byte), Integer))
-        Me.Generar.FlatAppearance.BorderSize = 0
-        Me.Generar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Generar.Font = New System.Drawing.Font("Century Gothic", 10.0!)
-        Me.Generar.ForeColor = System.Drawing.Color.White
-        Me.Generar.Location = New System.Drawing.Point(542, 643)
-        Me.Generar.Name = "Generar"
-        Me.Generar.Size = New System.Drawing.Size(224, 36)
-        Me.Generar.TabIndex = 19
-        Me.Generar.Text = "Regresar al menú"
-        Me.Generar.UseVisualStyleBackColor = False
+        Me.Regresar.BackColor = System.Drawing.Color.FromArgb(CType(CType(7, Byte), Integer), CType(CType(121, Byte), Integer), CType(CType(228, Byte), Integer))
+        Me.Regresar.FlatAppearance.BorderSize = 0
+        Me.Regresar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Regresar.Font = New System.Drawing.Font("Century Gothic", 10.0!)
+        Me.Regresar.ForeColor = System.Drawing.Color.White
+        Me.Regresar.Location = New System.Drawing.Point(542, 643)
+        Me.Regresar.Name = "Regresar"
+        Me.Regresar.Size = New System.Drawing.Size(224, 36)
+        Me.Regresar.TabIndex = 19
+        Me.Regresar.Text = "Regresar al menú"
+        Me.Regresar.UseVisualStyleBackColor = False
         '
         'OpenFileDialog1
         '
@@ -409,7 +409,7 @@ Partial Class Form2
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.TextBox5)
         Me.Controls.Add(Me.Label8)
-        Me.Controls.Add(Me.Generar)
+        Me.Controls.Add(Me.Regresar)
         Me.Controls.Add(Me.Guardar)
         Me.Controls.Add(Me.TextBox4)
         Me.Controls.Add(Me.Label7)
@@ -456,7 +456,7 @@ Partial Class Form2
     Friend WithEvents Label7 As Label
     Friend WithEvents TextBox4 As TextBox
     Friend WithEvents Guardar As Button
-    Friend WithEvents Generar As Button
+    Friend WithEvents Regresar As Button
     Friend WithEvents SaveFileDialog1 As SaveFileDialog
     Friend WithEvents OpenFileDialog1 As OpenFileDialog
     Friend WithEvents Label8 As Label

@@ -98,7 +98,7 @@ Public Class Form2
         ComboBox2.Text = String.Empty
         ComboBox3.Text = String.Empty
     End Sub
-    Private Sub Generar_Click(sender As Object, e As EventArgs) Handles Generar.Click
+    Private Sub Regresar_Click(sender As Object, e As EventArgs) Handles Regresar.Click
         Libro.Close(False)
         ExcelApp.Quit()
         Libro = Nothing

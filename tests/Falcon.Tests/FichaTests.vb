@@ -111,7 +111,7 @@ Public Class FichaTests
         Fill(ficha, "Soldar")
         ficha.Agregar.PerformClick()
         Dim excel = Field(ficha, "ExcelApp")
-        ficha.Generar.PerformClick()
+        ficha.Regresar.PerformClick()
         Assert.True(ficha.IsDisposed)
         Assert.Null(Field(ficha, "ExcelApp"))
         Assert.Equal(0, excel.Workbooks.Count)
@@ -122,7 +122,7 @@ Public Class FichaTests
         Dim again = Open(Of Form2)()
         Assert.NotSame(ficha, again)
 
-        again.Generar.PerformClick()
+        again.Regresar.PerformClick()
         ask = Open(Of Form3)()
         Assert.Equal("Si", ask.Si.Text)
         ask.Si.PerformClick()
